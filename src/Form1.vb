@@ -49,6 +49,7 @@ Class Form1
         End If
         If sg < 2 Then
             MessageBox.Show("Strahler viel zu dick, neue Abmessung wählen")
+            Exit Sub
         End If
         vk = Math.Round(vk, 3) 'mit drei Nachkommastellen
         vkBox.Text = Convert.ToString(vk) 'Verkürzungsfaktor in Text umgewandelt
@@ -203,9 +204,9 @@ Class Form1
 
             If slv = 1 Then
                 meldeLabel.Visible = True
-                ' In arithmetic a True comparison counts as -1 and False as 0, so each condition
-                ' that holds lowers Lumf by one before the text is joined.
-                meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf + (el < 0.25 * Wellenlength) + (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
+                ' A True comparison counts as -1, so subtracting it raises Lumf by one for each
+                ' condition that holds.
+                meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf - (el < 0.25 * Wellenlength) - (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
                     "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * h & "m"
             End If
 
@@ -257,7 +258,7 @@ Class Form1
             uHBox.Visible = True
             vlLabel.Visible = True
             meldeLabel.Visible = True
-            meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf + (el < 0.25 * Wellenlength) + (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
+            meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf - (el < 0.25 * Wellenlength) - (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
                     "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * h & "m"
         End If
 
