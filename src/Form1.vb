@@ -19,12 +19,17 @@ Class Form1
 
         'Daten aus der Eingabemaske abholen
 
-        f = Convert.ToDouble(fBox.Text) 'Frequenz aus Text in Double wandeln, da Textfelder umgewandelt werden müssen 
         Dim d, h As Double 'Dicke und Länge deklarieren, da manche Taschenrechner den Dezimaltrenner bei der Umwandlung Text> double verschlucen
-        d = Convert.ToDouble(dBox.Text) 'Dicke, siehe darüber
-        ' h holds the radiator length from lBox. The height from hBox is read later as h1, and
-        ' only for antennas under Lambda/8.
-        h = Convert.ToDouble(lBox.Text) 'Länge, siehe darüber
+        Try
+            f = Convert.ToDouble(fBox.Text) 'Frequenz aus Text in Double wandeln, da Textfelder umgewandelt werden müssen 
+            d = Convert.ToDouble(dBox.Text) 'Dicke, siehe darüber
+            ' h holds the radiator length from lBox. The height from hBox is read later as h1, and
+            ' only for antennas under Lambda/8.
+            h = Convert.ToDouble(lBox.Text) 'Länge, siehe darüber
+        Catch ex As FormatException
+            MessageBox.Show("keine Zahl, bitte neue Eingabe")
+            Exit Sub
+        End Try
 
         'Formelm ausrechen
 
@@ -212,9 +217,15 @@ Class Form1
 
 
             Dim h1 As Double
-            h1 = Convert.ToDouble(hBox.Text) 'Elbis-H in Höhe wandeln
+            Try
+                h1 = Convert.ToDouble(hBox.Text) 'Elbis-H in Höhe wandeln
+            Catch ex As FormatException
+                MessageBox.Show("keine Zahl, bitte neue Eingabe")
+                Exit Sub
+            End Try
             If h1 > 0.8 * h Then 'bei 0 bis 0.8 * h Höhe erlaubt
                 MessageBox.Show("zu hoch, bitte neue Eingabe")
+                Exit Sub
             End If
             If (h1 > 0) Then
                 Dim uh As Double
@@ -241,15 +252,18 @@ Class Form1
                 "Daher Die länge wenigstens um +/- " & Math.Round(0.05 * Wellenlength, 2) & " Meter kürzen. Neue, geänderte Daten eingeben."
         End If
 
-        ' These two blocks run last and overwrite any message set above. If xl is exactly 0,
-        ' Math.Sign gives 0 and neither block runs.
+        ' These two blocks run last and set the message, but keep the one set above for no
+        ' reactance (sl < 1) or for the half-wave type (sl > 360, which a radiator under Lambda/8
+        ' also reaches). If xl is exactly 0, Math.Sign gives 0 and neither block runs.
         If slv = -1 Then
             uHBox.Visible = False
             vlLabel.Visible = False
             pfBox.Visible = True
             Label2.Visible = True
             meldeLabel.Visible = True
-            meldeLabel.Text = "Die Antenne ist " & Lumf & " * größer als Lambda/4 und muss kapazitiv verkürzt werden"
+            If sl >= 1 And sl <= 360 Then
+                meldeLabel.Text = "Die Antenne ist " & Lumf & " * größer als Lambda/4 und muss kapazitiv verkürzt werden"
+            End If
         End If
 
         If slv = 1 Then
@@ -258,8 +272,10 @@ Class Form1
             uHBox.Visible = True
             vlLabel.Visible = True
             meldeLabel.Visible = True
-            meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf - (el < 0.25 * Wellenlength) - (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
+            If sl >= 1 And (sl <= 360 Or el < Wellenlength / 8) Then
+                meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf - (el < 0.25 * Wellenlength) - (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
                     "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * h & "m"
+            End If
         End If
 
     End Sub

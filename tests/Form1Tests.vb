@@ -14,6 +14,21 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ' Closes the warning that Rechnen shows, so that PerformClick returns.
+    Private Shared Sub MeldungSchliessen()
+        Dim uhr As New Windows.Forms.Timer() With {.Interval = 200}
+        AddHandler uhr.Tick, Sub()
+                                 For Each offen As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                     If Not TypeOf offen Is Form1 Then
+                                         uhr.Stop()
+                                         offen.Close()
+                                         Exit For
+                                     End If
+                                 Next
+                             End Sub
+        uhr.Start()
+    End Sub
+
     <Fact>
     Public Sub RechnenMitVorgabewertenZeigtSpule()
         Using form = Rechne("3,69", "3", "10", "0")
@@ -40,6 +55,25 @@ Public Class Form1Tests
             Assert.False(form.vlLabel.Visible)
             Assert.NotEqual("", form.pfBox.Text)
             Assert.Equal("Die Antenne ist 1 * größer als Lambda/4 und muss kapazitiv verkürzt werden", form.meldeLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HalbwellenStrahlerBehaeltWarnung()
+        Using form = Rechne("3,69", "40", "10", "0")
+            Assert.StartsWith("Hochohmiger Lambda/2-Typ", form.meldeLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FehleingabeBrichtRechnungAb()
+        MeldungSchliessen()
+        Using form = Rechne("", "3", "10", "0")
+            Assert.Equal("", form.wlBox.Text)
+        End Using
+        MeldungSchliessen()
+        Using form = Rechne("3,69", "3", "2000", "0")
+            Assert.Equal("", form.vkBox.Text)
         End Using
     End Sub
 
