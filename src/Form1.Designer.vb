@@ -36,14 +36,14 @@ Partial Class Form1
         Me.wlBox = New System.Windows.Forms.TextBox()
         Me.slgBox = New System.Windows.Forms.TextBox()
         Me.rsBox = New System.Windows.Forms.TextBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.wlLabel = New System.Windows.Forms.Label()
         Me.sgLabel = New System.Windows.Forms.Label()
         Me.rLabel = New System.Windows.Forms.Label()
         Me.pfBox = New System.Windows.Forms.TextBox()
         Me.uHBox = New System.Windows.Forms.TextBox()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.pfLabel = New System.Windows.Forms.Label()
         Me.vlLabel = New System.Windows.Forms.Label()
-        Me.rechnenBottom = New System.Windows.Forms.Button()
+        Me.rechnenButton = New System.Windows.Forms.Button()
         Me.endeButton = New System.Windows.Forms.Button()
         Me.rsLabel = New System.Windows.Forms.Label()
         Me.rfBox = New System.Windows.Forms.TextBox()
@@ -199,15 +199,15 @@ Partial Class Form1
         Me.rsBox.Size = New System.Drawing.Size(110, 20)
         Me.rsBox.TabIndex = 13
         '
-        'Label1
+        'wlLabel
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(439, 121)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(127, 20)
-        Me.Label1.TabIndex = 14
-        Me.Label1.Text = "Wellenlänge (m) "
+        Me.wlLabel.AutoSize = True
+        Me.wlLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.wlLabel.Location = New System.Drawing.Point(439, 121)
+        Me.wlLabel.Name = "wlLabel"
+        Me.wlLabel.Size = New System.Drawing.Size(127, 20)
+        Me.wlLabel.TabIndex = 14
+        Me.wlLabel.Text = "Wellenlänge (m) "
         '
         'sgLabel
         '
@@ -243,15 +243,15 @@ Partial Class Form1
         Me.uHBox.Size = New System.Drawing.Size(110, 20)
         Me.uHBox.TabIndex = 18
         '
-        'Label2
+        'pfLabel
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(768, 395)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(189, 20)
-        Me.Label2.TabIndex = 19
-        Me.Label2.Text = "Verkürzungkapazität (pF)"
+        Me.pfLabel.AutoSize = True
+        Me.pfLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.pfLabel.Location = New System.Drawing.Point(768, 395)
+        Me.pfLabel.Name = "pfLabel"
+        Me.pfLabel.Size = New System.Drawing.Size(189, 20)
+        Me.pfLabel.TabIndex = 19
+        Me.pfLabel.Text = "Verkürzungkapazität (pF)"
         '
         'vlLabel
         '
@@ -263,15 +263,15 @@ Partial Class Form1
         Me.vlLabel.TabIndex = 20
         Me.vlLabel.Text = "Verlängerungsspule (uH)"
         '
-        'rechnenBottom
+        'rechnenButton
         '
-        Me.rechnenBottom.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.rechnenBottom.Location = New System.Drawing.Point(1053, 487)
-        Me.rechnenBottom.Name = "rechnenBottom"
-        Me.rechnenBottom.Size = New System.Drawing.Size(86, 38)
-        Me.rechnenBottom.TabIndex = 21
-        Me.rechnenBottom.Text = "Rechnen"
-        Me.rechnenBottom.UseVisualStyleBackColor = True
+        Me.rechnenButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rechnenButton.Location = New System.Drawing.Point(1053, 487)
+        Me.rechnenButton.Name = "rechnenButton"
+        Me.rechnenButton.Size = New System.Drawing.Size(86, 38)
+        Me.rechnenButton.TabIndex = 21
+        Me.rechnenButton.Text = "Rechnen"
+        Me.rechnenButton.UseVisualStyleBackColor = True
         '
         'endeButton
         '
@@ -531,14 +531,14 @@ Partial Class Form1
         Me.Controls.Add(Me.rfBox)
         Me.Controls.Add(Me.rsLabel)
         Me.Controls.Add(Me.endeButton)
-        Me.Controls.Add(Me.rechnenBottom)
+        Me.Controls.Add(Me.rechnenButton)
         Me.Controls.Add(Me.vlLabel)
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.pfLabel)
         Me.Controls.Add(Me.uHBox)
         Me.Controls.Add(Me.pfBox)
         Me.Controls.Add(Me.rLabel)
         Me.Controls.Add(Me.sgLabel)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.wlLabel)
         Me.Controls.Add(Me.rsBox)
         Me.Controls.Add(Me.slgBox)
         Me.Controls.Add(Me.wlBox)
@@ -574,14 +574,14 @@ Partial Class Form1
     Friend WithEvents wlBox As TextBox
     Friend WithEvents slgBox As TextBox
     Friend WithEvents rsBox As TextBox
-    Friend WithEvents Label1 As Label
+    Friend WithEvents wlLabel As Label
     Friend WithEvents sgLabel As Label
     Friend WithEvents rLabel As Label
     Friend WithEvents pfBox As TextBox
     Friend WithEvents uHBox As TextBox
-    Friend WithEvents Label2 As Label
+    Friend WithEvents pfLabel As Label
     Friend WithEvents vlLabel As Label
-    Friend WithEvents rechnenBottom As System.Windows.Forms.Button
+    Friend WithEvents rechnenButton As System.Windows.Forms.Button
     Friend WithEvents endeButton As System.Windows.Forms.Button
     Friend WithEvents rsLabel As Label
     Friend WithEvents rfBox As TextBox

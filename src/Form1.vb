@@ -6,7 +6,7 @@ Class Form1
 
     End Sub
 
-    Private Sub rechnenBottom_Click(sender As Object, e As EventArgs) Handles rechnenBottom.Click
+    Private Sub rechnenBottom_Click(sender As Object, e As EventArgs) Handles rechnenButton.Click
 
         'Vorauswahl zurück setzen
 
@@ -232,7 +232,7 @@ Class Form1
                 ' 1.570795 is π/2. At h1 = 0 the sine is 1 and uh equals xl. At h1 = 0.8 * h the
                 ' sine is about 0.309, so uh is about 3.2 times xl.
                 uh = Math.Round(xl / Math.Sin(1.570795 * (h - h1) / h))
-                Label2.Visible = False
+                pfLabel.Visible = False
                 ' These stay hidden on later runs until a run ends with slv = -1.
                 pfBox.Visible = False
                 uHBox.Text = Convert.ToString(uh)
@@ -259,7 +259,7 @@ Class Form1
             uHBox.Visible = False
             vlLabel.Visible = False
             pfBox.Visible = True
-            Label2.Visible = True
+            pfLabel.Visible = True
             meldeLabel.Visible = True
             If sl >= 1 And sl <= 360 Then
                 meldeLabel.Text = "Die Antenne ist " & Lumf & " * größer als Lambda/4 und muss kapazitiv verkürzt werden"
@@ -268,7 +268,7 @@ Class Form1
 
         If slv = 1 Then
             pfBox.Visible = False
-            Label2.Visible = False
+            pfLabel.Visible = False
             uHBox.Visible = True
             vlLabel.Visible = True
             meldeLabel.Visible = True

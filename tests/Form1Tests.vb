@@ -10,7 +10,7 @@ Public Class Form1Tests
         form.lBox.Text = l
         form.dBox.Text = d
         form.hBox.Text = h
-        form.rechnenBottom.PerformClick()
+        form.rechnenButton.PerformClick()
         Return form
     End Function
 
@@ -50,7 +50,7 @@ Public Class Form1Tests
     Public Sub LangerStrahlerZeigtKapazitaet()
         Using form = Rechne("3,69", "30", "10", "0")
             Assert.True(form.pfBox.Visible)
-            Assert.True(form.Label2.Visible)
+            Assert.True(form.pfLabel.Visible)
             Assert.False(form.uHBox.Visible)
             Assert.False(form.vlLabel.Visible)
             Assert.NotEqual("", form.pfBox.Text)
