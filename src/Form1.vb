@@ -15,17 +15,16 @@ Class Form1
 
         'Variablen definieren
 
-        Dim Wellenlength, f, wl, sg, vk, l, el, eh, wll As Double
+        Dim Wellenlength, f, wl, sg, vk, el, eh, wll As Double
 
         'Daten aus der Eingabemaske abholen
 
-        Dim d, h As Double 'Dicke und Länge deklarieren, da manche Taschenrechner den Dezimaltrenner bei der Umwandlung Text> double verschlucen
+        Dim d, l As Double 'Dicke und Länge deklarieren, da manche Taschenrechner den Dezimaltrenner bei der Umwandlung Text> double verschlucen
         Try
             f = Convert.ToDouble(fBox.Text) 'Frequenz aus Text in Double wandeln, da Textfelder umgewandelt werden müssen 
             d = Convert.ToDouble(dBox.Text) 'Dicke, siehe darüber
-            ' h holds the radiator length from lBox. The height from hBox is read later as h1, and
-            ' only for antennas under Lambda/8.
-            h = Convert.ToDouble(lBox.Text) 'Länge, siehe darüber
+            ' The height from hBox is read later, and only for antennas under Lambda/8.
+            l = Convert.ToDouble(lBox.Text) 'Länge, siehe darüber
         Catch ex As FormatException
             MessageBox.Show("keine Zahl, bitte neue Eingabe")
             Exit Sub
@@ -36,21 +35,21 @@ Class Form1
         Wellenlength = 300 / f 'Wellenlänge dimensionslos
         wl = Wellenlength
         ' Length is in m and thickness in mm, so 1000 matches the units: 3 m and 10 mm give 300.
-        sg = h / d * 1000 'Sclankheitsfaktor
+        sg = l / d * 1000 'Sclankheitsfaktor
         wlBox.Text = Convert.ToString(Math.Round(wl, 3)) 'Wellenlänge mit drei Nachkommastellen in obree Bos schreiben in Text umgewandelt
         slgBox.Text = Convert.ToString(sg)
 
         'Verkürzungsfaktor
 
         If sg >= 2 And sg <= 8 Then     'untere Grenze 2...8
-            ' VB ignores case, so Sg is sg. This equals 1/sqrt(sg): sg = 4 gives 0.5.
-            vk = Sg ^ (-0.25) / Sg ^ 0.25
+            ' This equals 1/sqrt(sg): sg = 4 gives 0.5.
+            vk = sg ^ (-0.25) / sg ^ 0.25
         End If
         If sg > 8 And sg <= 300 Then    '8...300
-            vk = Sg ^ 0.02 / (1.145 - 2.5 / Sg)
+            vk = sg ^ 0.02 / (1.145 - 2.5 / sg)
         End If
         If sg > 300 Then  '> 300
-            vk = (Sg - 9) / Sg
+            vk = (sg - 9) / sg
         End If
         If sg < 2 Then
             MessageBox.Show("Strahler viel zu dick, neue Abmessung wählen")
@@ -62,7 +61,7 @@ Class Form1
 
         'Strahler elektrische Länge
 
-        el = h / vk
+        el = l / vk
         el = Math.Round(el, 3) 'mit drei Nachkommastellen
         elBox.Text = Convert.ToString(el) 'elektr. Stahlerläng[deklariert in eine Text umgewandelt
 
@@ -77,9 +76,9 @@ Class Form1
 
         'Induktivität des Viertelresonanzschwingkreises zm Schwingbetrieb
         Dim eind As Double
-        eind = 1.113 * h / 2 / Math.Log(1.15 * sg) * 100 'Sreifenantenne
+        eind = 1.113 * l / 2 / Math.Log(1.15 * sg) * 100 'Sreifenantenne
         Dim lind As Double
-        lind = h * Math.Log(1.15 * sg) / 5 'Drochtantenne
+        lind = l * Math.Log(1.15 * sg) / 5 'Drochtantenne
         lind = Math.Round(lind, 3)
         indTextBox.Text = Convert.ToString(lind)
 
@@ -95,7 +94,7 @@ Class Form1
 
         Dim rs As Double
         Dim ad As Double
-        ad = h / Wellenlength 'Antennnenlänge Wellenlänge Dimensionslos
+        ad = l / Wellenlength 'Antennnenlänge Wellenlänge Dimensionslos
         If ad >= 0 And ad < 0.3 Then
             ' 3 m at 81.301 m gives ad ≈ 0.0369 and rs ≈ 0.87 Ohm.
             rs = 640 * ad ^ 2 'Ohm               Wellenlänge kleiner als 0,3 mod und in ohm umgewandelt
@@ -127,7 +126,7 @@ Class Form1
         'Verlustwiderstand
 
         Dim rv As Double
-        rv = 1.0 + 0.1 * h + f ^ 0.125
+        rv = 1.0 + 0.1 * l + f ^ 0.125
         rv = Math.Round(rv, 1)
         rvBox.Text = Convert.ToString(rv) 'Text umwandeln
 
@@ -212,26 +211,26 @@ Class Form1
                 ' A True comparison counts as -1, so subtracting it raises Lumf by one for each
                 ' condition that holds.
                 meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf - (el < 0.25 * Wellenlength) - (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
-                    "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * h & "m"
+                    "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * l & "m"
             End If
 
 
-            Dim h1 As Double
+            Dim h As Double
             Try
-                h1 = Convert.ToDouble(hBox.Text) 'Elbis-H in Höhe wandeln
+                h = Convert.ToDouble(hBox.Text) 'Elbis-H in Höhe wandeln
             Catch ex As FormatException
                 MessageBox.Show("keine Zahl, bitte neue Eingabe")
                 Exit Sub
             End Try
-            If h1 > 0.8 * h Then 'bei 0 bis 0.8 * h Höhe erlaubt
+            If h > 0.8 * l Then 'bei 0 bis 0.8 * l Höhe erlaubt
                 MessageBox.Show("zu hoch, bitte neue Eingabe")
                 Exit Sub
             End If
-            If (h1 > 0) Then
+            If (h > 0) Then
                 Dim uh As Double
-                ' 1.570795 is π/2. At h1 = 0 the sine is 1 and uh equals xl. At h1 = 0.8 * h the
+                ' 1.570795 is π/2. At h = 0 the sine is 1 and uh equals xl. At h = 0.8 * l the
                 ' sine is about 0.309, so uh is about 3.2 times xl.
-                uh = Math.Round(xl / Math.Sin(1.570795 * (h - h1) / h))
+                uh = Math.Round(xl / Math.Sin(1.570795 * (l - h) / l))
                 pfLabel.Visible = False
                 ' These stay hidden on later runs until a run ends with slv = -1.
                 pfBox.Visible = False
@@ -274,7 +273,7 @@ Class Form1
             meldeLabel.Visible = True
             If sl >= 1 And (sl <= 360 Or el < Wellenlength / 8) Then
                 meldeLabel.Text = "Die Antenne ist kürzerl als " & Lumf - (el < 0.25 * Wellenlength) - (el > Wellenlength / 2) & " * Lambda /4" & vbCrLf & "und muss mit einer Verlängerungssule auf Resonanz gebracht werden." & vbCrLf & _
-                    "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * h & "m"
+                    "Sie können jetzt wählen: Spule am Fußpunkt (H = 0) oder bei H < " & 0.8 * l & "m"
             End If
         End If
 
