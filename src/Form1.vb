@@ -15,7 +15,7 @@ Class Form1
 
         'Variablen definieren
 
-        Dim Wellenlength, f, wl, sg, vk, el, eh, wll As Double
+        Dim Wellenlength, f, sg, vk, el, eh, wll As Double
 
         'Daten aus der Eingabemaske abholen
 
@@ -33,10 +33,9 @@ Class Form1
         'Formelm ausrechen
 
         Wellenlength = 300 / f 'Wellenlänge dimensionslos
-        wl = Wellenlength
         ' Length is in m and thickness in mm, so 1000 matches the units: 3 m and 10 mm give 300.
         sg = l / d * 1000 'Sclankheitsfaktor
-        wlBox.Text = Convert.ToString(Math.Round(wl, 3)) 'Wellenlänge mit drei Nachkommastellen in obree Bos schreiben in Text umgewandelt
+        wlBox.Text = Convert.ToString(Math.Round(Wellenlength, 3)) 'Wellenlänge mit drei Nachkommastellen in obree Bos schreiben in Text umgewandelt
         slgBox.Text = Convert.ToString(sg)
 
         'Verkürzungsfaktor
@@ -171,11 +170,11 @@ Class Form1
         Dim fu As Double
         fu = f - bb / 2
         fu = Math.Round(fu, 3)
-        fuBox.Text = Math.Round(fu, 3)
+        fuBox.Text = fu
         Dim fo As Double
         fo = f + bb / 2
         fo = Math.Round(fo, 3)
-        foBox.Text = Math.Round(fo, 3)
+        foBox.Text = fo
 
 
         'Bandbreie in prozent
