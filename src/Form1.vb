@@ -6,7 +6,7 @@ Class Form1
 
     End Sub
 
-    Private Sub rechnenBottom_Click(sender As Object, e As EventArgs) Handles rechnenButton.Click
+    Private Sub rechnenButton_Click(sender As Object, e As EventArgs) Handles rechnenButton.Click
 
         'Vorauswahl zurück setzen
 
